@@ -1,0 +1,32 @@
+Module iofunk1
+    ''' <summary>
+    ''' Lines are stored from index 1, so index 0 stays unused and at most 9999999 lines fit.
+    ''' </summary>
+    Public txtline(9999999) As String 'Array der Textzeilen
+    Public zeilen As Long 'Anzahl der Zeilen
+
+    Public Sub readfile(ByVal x As String)
+        Dim tmp As String
+        ' Reads with the system's default ANSI code page.
+        Dim filename As New System.IO.StreamReader(x, System.Text.Encoding.Default)
+        tmp = filename.ReadLine
+        zeilen = 0
+        ' An empty file leaves zeilen at 0.
+        Do Until tmp Is Nothing
+            zeilen += 1
+            txtline(zeilen) = tmp
+            'line-by-line readin
+            tmp = filename.ReadLine()
+        Loop
+        filename.Close()
+    End Sub
+    Public Sub writefile(ByVal x As String)
+        Dim i As Long
+        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(x)
+            For i = 1 To zeilen
+                sw.WriteLine(txtline(i))
+            Next
+            sw.Close()
+        End Using
+    End Sub
+End Module
