@@ -23,6 +23,12 @@ Partial Public Class Form1
     Dim fadeout As Boolean = False
     Dim fade As Double = 1
     Dim oktoclose As Boolean = False
+    Dim zeile As Long
+    Dim anzahl As Long
+    Dim schleif As Long
+    Dim startline As Long
+    Dim dualzahl As String
+    Dim teiler As String
 
     Public Sub New()
         InitializeComponent()

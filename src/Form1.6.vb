@@ -230,12 +230,12 @@ exitloop:
             For i = 1 To t.Length
                 a *= i
             Next
-            ' j is reset before perm3; afterwards the file receives txtline(1) through txtline(j)
-            ' as they stand.
-            TabControl1.Enabled = False : j = 0
+            ' perm3 counts its lines in zeile and shows startline - zeile, so zeile starts at 0
+            ' and startline at a; afterwards the file receives txtline(1) through txtline(zeile).
+            TabControl1.Enabled = False : zeile = 0 : startline = a
             perm3("", TextBox26.Text)
             Using writer As StreamWriter = New StreamWriter(TextBox24.Text)
-                For i = 1 To j
+                For i = 1 To zeile
                     writer.WriteLine(txtline(i))
                 Next
                 writer.Close()

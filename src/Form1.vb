@@ -221,4 +221,23 @@
     Public mark As Boolean
     Public morseoff As Boolean
 
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        ' Started by Form1_FormClosing: fades the window out in steps of 0.02 like start's
+        ' Timer1_Tick, then lets the close through. The splash is only hidden, so the whole
+        ' program is ended.
+        fadeout = True
+        If fade > 0 Then
+            fade -= 0.02
+            Opacity = fade
+        Else
+            Timer1.Enabled = False
+            oktoclose = True
+            Application.Exit()
+        End If
+    End Sub
+
+    Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+        Me.BringToFront()
+    End Sub
+
 End Class

@@ -1,0 +1,31 @@
+Public Class RsaTests
+    <Fact>
+    Public Sub KeysFromTypedValuesCarryTextThroughEncryptionAndBack()
+        UI.Run(Sub()
+                   Dim f = UI.Main(UI.Forms.Form1.rsa)
+                   f.TextBox36.Text = "67591"
+                   f.TextBox37.Text = "67072"
+                   f.Button60.PerformClick()
+                   Dim e As Long = CLng(f.TextBox38.Text), d As Long = CLng(f.TextBox39.Text)
+                   Assert.Equal(1L, (e * d) Mod 67072)
+                   f.TextBox38.Text = "11"
+                   f.Button63.PerformClick()
+                   Assert.Equal("12195", f.TextBox39.Text)
+                   UI.Forms.winout.tb1.Text = "Hallo RSA"
+                   f.Button61.PerformClick()
+                   Assert.DoesNotContain("Hallo", UI.Forms.winout.tb2.Text)
+                   UI.Forms.winout.tb1.Text = ""
+                   f.Button62.PerformClick()
+                   Assert.Equal("Hallo RSA ", UI.Forms.winout.tb1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SmallPhiIsReported()
+        UI.Run(Sub()
+                   Dim f = UI.Main(UI.Forms.Form1.rsa)
+                   f.TextBox37.Text = "8"
+                   Assert.Contains("kein sinnvoller wert in PHI(N)", UI.Messages(Sub() f.Button60.PerformClick()))
+               End Sub)
+    End Sub
+End Class
