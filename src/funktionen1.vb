@@ -964,7 +964,7 @@ Module funktionen1
         If x = "0" Then
             number = "00"
         Else
-            If result = True Then
+            If result = True And x <> "1" Then
                 number = "0"
             Else
                 If x = "1" Then

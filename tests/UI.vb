@@ -68,6 +68,11 @@ Friend Module UI
         Return True
     End Function
 
+    ''' <summary>Raises an event the way the user would, through the control's protected On... method.</summary>
+    Public Sub Raise(ByVal target As Control, ByVal onEvent As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(onEvent, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(target, New Object() {args})
+    End Sub
+
     ''' <summary>Runs action and returns the texts of the message boxes it opened.</summary>
     Public Function Messages(ByVal action As Action) As String
         said = ""
