@@ -6,10 +6,10 @@ Partial Public Class Form1
         If i < 9 Then MsgBox("kein sinnvoller wert in PHI(N)") : Exit Sub
         Randomize()
         Do
-            ' Rnd returns values in [0,1), so the candidate lies between 0 and phi(N); a draw that
-            ' isn't coprime to phi(N) is simply retried.
+            ' Rnd returns values in [0,1), so the candidate lies between 0 and phi(N); a draw of 0
+            ' (ggt needs positive arguments) or one that isn't coprime to phi(N) is retried.
             j = i * Rnd()
-        Loop Until ggt(i, j) = 1
+        Loop Until j > 0 AndAlso ggt(i, j) = 1
         TextBox38.Text = j
         ' Private exponent is the inverse of e modulo phi(N); e.g. phi=20, e=3 gives d=7, since
         ' 3*7=21 leaves 1.

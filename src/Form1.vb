@@ -240,4 +240,58 @@
         Me.BringToFront()
     End Sub
 
+    Private Sub PictureBox5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseMove
+        ' Bounds that are no whole numbers or are the wrong way round are ignored.
+        Dim lo, hi As Integer
+        If Not Integer.TryParse(TextBox2.Text, lo) Or Not Integer.TryParse(TextBox3.Text, hi) Then Exit Sub
+        If lo > hi Then Exit Sub
+        Randomize()
+        ' Rnd is below 1, so Int(...) runs from 0 to hi - lo and both bounds can come out.
+        j = lo + Int((CDbl(hi) - lo + 1) * Rnd())
+        TextBox29.Text = j
+    End Sub
+
+    Private Sub Button55_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button55.Click
+        ' The characters of all ticked classes form one pool to draw from.
+        s = ""
+        If CheckBox9.Checked Then s &= "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
+        If CheckBox10.Checked Then s &= "abcdefghijklmnopqrstuvwxyz"
+        If CheckBox11.Checked Then s &= "äöüÄÖÜß"
+        If CheckBox12.Checked Then s &= "!§$%&/()=?*+#-_.:,;<>@"
+        If CheckBox13.Checked Then s &= "0123456789"
+        If s = "" Then MsgBox("Bitte wähle mindestens eine Zeichenart aus !") : Exit Sub
+        a = numonly(TextBox30.Text)
+        If a < 1 Or a > 1000 Then MsgBox("Die Zeichenanzahl sollte zwischen 1 und 1000 liegen !") : Exit Sub
+        Randomize()
+        t = ""
+        For i = 1 To a
+            t &= s.Substring(Int(s.Length * Rnd()), 1)
+        Next
+        TextBox31.Text = t
+    End Sub
+
+    Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
+        ' Two different primes from 257 to 999: N = p*q is then above 65536, so every
+        ' two-character block of Button61 is below N, and small enough for the Long arithmetic.
+        Randomize()
+        Do
+            a = 257 + Int(743 * Rnd())
+        Loop Until isprime(a)
+        Do
+            b = 257 + Int(743 * Rnd())
+        Loop Until isprime(b) And b <> a
+        TextBox34.Text = a
+        TextBox35.Text = b
+    End Sub
+
+    Private Sub Button59_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button59.Click
+        a = numonly(TextBox34.Text)
+        b = numonly(TextBox35.Text)
+        ' The size check keeps p*q within Long and isprime short.
+        If CDbl(a) * b >= 1.0E+18 Then MsgBox("p und q sind zu groß !") : Exit Sub
+        If Not isprime(a) Or Not isprime(b) Then MsgBox("p und q müssen Primzahlen sein !") : Exit Sub
+        TextBox36.Text = a * b
+        TextBox37.Text = (a - 1) * (b - 1)
+    End Sub
+
 End Class

@@ -28,4 +28,37 @@ Public Class RsaTests
                    Assert.Contains("kein sinnvoller wert in PHI(N)", UI.Messages(Sub() f.Button60.PerformClick()))
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ChosenPrimesGiveKeysThatCarryTextThroughEncryptionAndBack()
+        UI.Run(Sub()
+                   Dim f = UI.Main(UI.Forms.Form1.rsa)
+                   f.Button58.PerformClick()
+                   Dim p As Long = CLng(f.TextBox34.Text), q As Long = CLng(f.TextBox35.Text)
+                   Assert.NotEqual(p, q)
+                   Assert.InRange(p * q, 65537L, 1000000L)
+                   ' Button59 accepts p and q only as primes.
+                   Assert.Equal("", UI.Messages(Sub() f.Button59.PerformClick()))
+                   Assert.Equal(CStr(p * q), f.TextBox36.Text)
+                   Assert.Equal(CStr((p - 1) * (q - 1)), f.TextBox37.Text)
+                   f.Button60.PerformClick()
+                   UI.Forms.winout.tb1.Text = "Geheim: RSA!"
+                   f.Button61.PerformClick()
+                   UI.Forms.winout.tb1.Text = ""
+                   f.Button62.PerformClick()
+                   Assert.Equal("Geheim: RSA!", UI.Forms.winout.tb1.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NonPrimePOrQIsReported()
+        UI.Run(Sub()
+                   Dim f = UI.Main(UI.Forms.Form1.rsa)
+                   f.TextBox34.Text = "257"
+                   f.TextBox35.Text = "221"
+                   f.TextBox36.Text = ""
+                   Assert.Contains("Primzahlen", UI.Messages(Sub() f.Button59.PerformClick()))
+                   Assert.Equal("", f.TextBox36.Text)
+               End Sub)
+    End Sub
 End Class
