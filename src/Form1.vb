@@ -261,7 +261,7 @@
         If CheckBox13.Checked Then s &= "0123456789"
         If s = "" Then MsgBox("Bitte wähle mindestens eine Zeichenart aus !") : Exit Sub
         a = numonly(TextBox30.Text)
-        If a < 1 Or a > 1000 Then MsgBox("Die Zeichenanzahl sollte zwischen 1 und 1000 liegen !") : Exit Sub
+        If a < 1 Then MsgBox("Die Zeichenanzahl sollte mindestens '1' betragen !") : Exit Sub
         Randomize()
         t = ""
         For i = 1 To a
