@@ -240,4 +240,198 @@
         Me.BringToFront()
     End Sub
 
+    Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
+        TextBox15.Text = alphonly(TextBox15.Text)
+        u = TextBox15.Text
+        Label36.Text = u.Length
+        If u = "" Then MsgBox("Bitte gib ein Codewort ein !") : Exit Sub
+        s = alphonly(winout.tb1.Text)
+        winout.tb1.Text = s
+        If s = "" Then Exit Sub
+        t = ""
+        For i = 0 To s.Length - 1
+            ' Vigenère: each letter is shifted by the code word letter at its position, the code
+            ' word repeated. With code word "kryptos", "h" (7) + "k" (10) gives 17, "r".
+            t = t & Chr((Asc(s.Substring(i, 1)) - 97 + Asc(u.Substring(i Mod u.Length, 1)) - 97) Mod 26 + 97)
+        Next
+        winout.tb2.Text = t
+    End Sub
+
+    Private Sub Button20_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
+        TextBox15.Text = alphonly(TextBox15.Text)
+        u = TextBox15.Text
+        Label36.Text = u.Length
+        If u = "" Then MsgBox("Bitte gib ein Codewort ein !") : Exit Sub
+        s = alphonly(winout.tb2.Text)
+        winout.tb2.Text = s
+        If s = "" Then Exit Sub
+        t = ""
+        For i = 0 To s.Length - 1
+            ' 26 is added before subtracting the shift, since VB Mod keeps the sign.
+            t = t & Chr((Asc(s.Substring(i, 1)) - 97 + 26 - (Asc(u.Substring(i Mod u.Length, 1)) - 97)) Mod 26 + 97)
+        Next
+        winout.tb1.Text = t
+    End Sub
+
+    Private Sub Button28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button28.Click
+        TextBox21.Text = alphonly(TextBox21.Text)
+        If TextBox21.Text = "" Then MsgBox("Bitte gib einen Schlüssel ein !") : Exit Sub
+        s = alphonly(winout.tb1.Text)
+        winout.tb1.Text = s
+        If s = "" Then Exit Sub
+        ' Autokey: the key stream is the key followed by the plain text itself.
+        u = TextBox21.Text & s
+        t = ""
+        For i = 0 To s.Length - 1
+            t = t & Chr((Asc(s.Substring(i, 1)) - 97 + Asc(u.Substring(i, 1)) - 97) Mod 26 + 97)
+        Next
+        winout.tb2.Text = t
+    End Sub
+
+    Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
+        TextBox21.Text = alphonly(TextBox21.Text)
+        If TextBox21.Text = "" Then MsgBox("Bitte gib einen Schlüssel ein !") : Exit Sub
+        s = alphonly(winout.tb2.Text)
+        winout.tb2.Text = s
+        If s = "" Then Exit Sub
+        u = TextBox21.Text
+        t = ""
+        For i = 0 To s.Length - 1
+            t = t & Chr((Asc(s.Substring(i, 1)) - 97 + 26 - (Asc(u.Substring(i, 1)) - 97)) Mod 26 + 97)
+            ' Each recovered letter extends the key stream, so u stays ahead of i.
+            u = u & t.Substring(i, 1)
+        Next
+        winout.tb1.Text = t
+    End Sub
+
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+        ' Only enabled while statistik is open, so its buchstabeneu boxes exist.
+        t = alphonly(winout.tb2.Text)
+        winout.tb2.Text = t
+        s = ""
+        For i = 0 To t.Length - 1
+            u = statistik.buchstabeneu(Asc(t.Substring(i, 1)) - 97).Text
+            If u = "." And CheckBox6.Checked Then u = t.Substring(i, 1).ToUpper
+            s = s & u
+        Next
+        winout.tb1.Text = s
+    End Sub
+
+    Private Sub Button21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button21.Click
+        t = alphonly(winout.tb2.Text)
+        winout.tb2.Text = t
+        If t = "" Then Exit Sub
+        TabControl1.Enabled = False
+        ProgressBar4.Visible = True
+        Label41.Visible = True
+        Label41.Text = "1/2"
+        Label41.Refresh()
+        ProgressBar4.Maximum = t.Length
+        ' Last start position (plus 1, so 0 means unseen) of each three-letter group, indexed by
+        ' its letters as a base-26 number: "aba" is (0 * 26 + 1) * 26 + 0 = 26.
+        Dim last(17575) As Long
+        a = 0
+        For i = 0 To t.Length - 3
+            b = ((Asc(t.Substring(i, 1)) - 97) * 26 + Asc(t.Substring(i + 1, 1)) - 97) * 26 + Asc(t.Substring(i + 2, 1)) - 97
+            ' The distance to the previous occurrence of the same group is kept.
+            If last(b) > 0 Then a += 1 : dif(a) = i + 1 - last(b)
+            last(b) = i + 1
+            ProgressBar4.Value = i
+            Application.DoEvents()
+        Next
+        Label41.Text = "2/2"
+        Label41.Refresh()
+        ProgressBar4.Maximum = 100
+        For b = 1 To 100
+            difmod(b) = 0
+            For i = 1 To a
+                If dif(i) Mod b = 0 Then difmod(b) += 1
+            Next
+            ProgressBar4.Value = b
+            Application.DoEvents()
+        Next
+        ProgressBar4.Visible = False
+        Label41.Visible = False
+        TabControl1.Enabled = True
+        If a = 0 Then MsgBox("Keine wiederholten Buchstabengruppen gefunden.") : Exit Sub
+        ' A size divides all distances its multiples divide, so small sizes count high, while
+        ' twice the key length divides only about half of the key length's distances. So the
+        ' block size is the largest size from 2 whose count is at least 80 % of the highest.
+        c = 0
+        For b = 2 To 100
+            If difmod(b) > c Then c = difmod(b)
+        Next
+        d = 1
+        For b = 2 To 100
+            If difmod(b) > 0 And difmod(b) >= 0.8 * c Then d = b
+        Next
+        TextBox16.Text = d
+    End Sub
+
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+        t = alphonly(winout.tb2.Text)
+        winout.tb2.Text = t
+        If t = "" Then Exit Sub
+        d = numonly(TextBox16.Text)
+        If d < 1 Or d > t.Length Then MsgBox("Die Blockgröße muss zwischen 1 und " & t.Length & " liegen !") : Exit Sub
+        s = ""
+        For b = 0 To d - 1
+            ' Column b holds the letters at positions b, b + d, b + 2d, ...
+            For j = 0 To 25
+                statcount(j) = 0
+            Next
+            For i = b To t.Length - 1 Step d
+                statcount(Asc(t.Substring(i, 1)) - 97) += 1
+            Next
+            c = 0
+            For j = 1 To 25
+                If statcount(j) > statcount(c) Then c = j
+            Next
+            ' The most frequent letter is taken as the image of "e" (4), so the key letter is
+            ' its shift: "i" (8) gives "e" - 4 = 4, "e".
+            s = s & Chr((c - 4 + 26) Mod 26 + 97)
+        Next
+        TextBox17.Text = s
+    End Sub
+
+    Private Sub Button23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button23.Click
+        TextBox17.Text = alphonly(TextBox17.Text)
+        u = TextBox17.Text
+        If u = "" Then MsgBox("Noch kein Schlüsselwort ermittelt !") : Exit Sub
+        s = alphonly(winout.tb2.Text)
+        winout.tb2.Text = s
+        If s = "" Then Exit Sub
+        t = ""
+        For i = 0 To s.Length - 1
+            t = t & Chr((Asc(s.Substring(i, 1)) - 97 + 26 - (Asc(u.Substring(i Mod u.Length, 1)) - 97)) Mod 26 + 97)
+        Next
+        winout.tb1.Text = t
+    End Sub
+
+    Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
+        t = alphonly(winout.tb2.Text)
+        winout.tb2.Text = t
+        ' The index needs at least two letters.
+        If t.Length < 2 Then Exit Sub
+        For j = 0 To 25
+            statcount(j) = 0
+        Next
+        For i = 0 To t.Length - 1
+            statcount(Asc(t.Substring(i, 1)) - 97) += 1
+        Next
+        x = t.Length
+        y = 0
+        For j = 0 To 25
+            y = y + statcount(j) * (statcount(j) - 1)
+        Next
+        ' Koinzidenzindex I = sum n_i(n_i - 1) / (n(n - 1)); German text has 0.0762, random
+        ' text 0.0385. The Double division gives infinity rather than an error when the
+        ' estimate's divisor is 0.
+        y = y / (x * (x - 1))
+        z = 0.0377 * x / ((x - 1) * y - 0.0385 * x + 0.0762)
+        Label57.Text = t.Length
+        Label58.Text = Format(y, "0.0000")
+        Label59.Text = Format(z, "0.00")
+    End Sub
+
 End Class
