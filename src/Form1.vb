@@ -292,6 +292,8 @@
         If Not isprime(a) Or Not isprime(b) Then MsgBox("p und q müssen Primzahlen sein !") : Exit Sub
         TextBox36.Text = a * b
         TextBox37.Text = (a - 1) * (b - 1)
+    End Sub
+
     Private Sub Button19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button19.Click
         TextBox15.Text = alphonly(TextBox15.Text)
         u = TextBox15.Text
