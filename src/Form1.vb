@@ -240,4 +240,58 @@
         Me.BringToFront()
     End Sub
 
+    Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
+        With ofd
+            .FileName = ""
+            .Filter = "text files (*.txt)|*.txt|All files (*.*)|*.*"
+            If .ShowDialog = DialogResult.OK Then
+                TextBox19.Text = .FileName
+            End If
+        End With
+    End Sub
+
+    Private Sub Button26_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
+        If Not IO.File.Exists(TextBox19.Text) Then MsgBox("Datei '" & TextBox19.Text & "' existiert nicht !") : Exit Sub
+        If TextBox18.Text = "" Then MsgBox("Noch keine Zeichenfolge angegeben !") : Exit Sub
+        ' perm compares against Form1's txtline(1 .. anzahl), so the dictionary is copied over.
+        readfile(TextBox19.Text)
+        anzahl = zeilen
+        For i = 1 To anzahl
+            txtline(i) = iofunk1.txtline(i)
+        Next
+        TextBox20.Text = ""
+        perm("", TextBox18.Text)
+    End Sub
+
+    Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click
+        With ofd
+            .FileName = ""
+            .Filter = "text files (*.txt)|*.txt|All files (*.*)|*.*"
+            If .ShowDialog = DialogResult.OK Then
+                TextBox23.Text = .FileName
+            End If
+        End With
+    End Sub
+
+    Private Sub Button31_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button31.Click
+        If Not IO.File.Exists(TextBox23.Text) Then MsgBox("Datei '" & TextBox23.Text & "' existiert nicht !") : Exit Sub
+        readfile(TextBox23.Text)
+        anzahl = zeilen
+        For i = 1 To anzahl
+            txtline(i) = iofunk1.txtline(i)
+        Next
+        DataGridView1.Rows.Clear()
+        ' perm2 pumps messages, so the tabs stay disabled until the search ends.
+        TabControl1.Enabled = False
+        ProgressBar6.Maximum = anzahl
+        ' perm2 compares the word in line startline only with the lines from startline on.
+        For startline = 1 To anzahl
+            If RadioButton1.Checked Or txtline(startline).Length = Val(TextBox25.Text) Then
+                perm2("", txtline(startline))
+            End If
+            ProgressBar6.Value = startline
+        Next
+        TabControl1.Enabled = True
+    End Sub
+
 End Class
