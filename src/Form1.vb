@@ -486,6 +486,8 @@
         Label57.Text = t.Length
         Label58.Text = Format(y, "0.0000")
         Label59.Text = Format(z, "0.00")
+    End Sub
+
     Private Sub Button25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         With ofd
             .FileName = ""
