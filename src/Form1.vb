@@ -240,4 +240,153 @@
         Me.BringToFront()
     End Sub
 
+    Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
+        y0 = bigdual(dezimalonly(TextBox27.Text))
+        y1 = bigdual(dezimalonly(TextBox28.Text))
+        ' kgV is taken of numbers above 0 (and dualggt2 never ends when both are 0).
+        If y0 = "0" Or y1 = "0" Then MsgBox("Bitte gib zwei Zahlen größer 0 ein.") : Exit Sub
+        ' kgV(a, b) = a / ggT(a, b) * b
+        Label67.Text = bigdez(dualmult(dualdiv(y0, dualggt2(y0, y1)), y1))
+    End Sub
+
+    Private Sub Button29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
+        TextBox22.Text = dezimalonly(TextBox22.Text)
+        dualzahl = bigdual(TextBox22.Text)
+        If dualzahl = "0" Then MsgBox("Bitte gib eine Zahl n größer 0 ein.") : Exit Sub
+        ' Factors n as Button5 does. isdualprime gives the smallest divisor, so equal primes come
+        ' one after another, and each new prime p turns PHI into PHI / p * (p - 1).
+        s = dualzahl
+        t = ""
+        Do Until dualzahl = "1"
+            teiler = isdualprime(dualzahl)
+            If teiler = "0" Then teiler = dualzahl
+            If teiler <> t Then s = dualmult(dualdiv(s, teiler), dualdif(teiler, "1")) : t = teiler
+            dualzahl = dualdiv(dualzahl, teiler)
+        Loop
+        Label62.Text = "PHI (n) = " & bigdez(s)
+    End Sub
+
+    ''' <summary>
+    ''' Reads a, b and c of the Modulo Taschenrechner as binary strings into y0, y1 and y2. Returns
+    ''' False after a message when the divisor named by teil ("b" or "c") is 0.
+    ''' </summary>
+    Private Function abc(Optional ByVal teil As String = "") As Boolean
+        y0 = bigdual(dezimalonly(RichTextBox1.Text))
+        y1 = bigdual(dezimalonly(RichTextBox2.Text))
+        y2 = bigdual(dezimalonly(RichTextBox3.Text))
+        If (teil = "b" And y1 = "0") Or (teil = "c" And y2 = "0") Then MsgBox(teil & " darf nicht 0 sein.") : Return False
+        Return True
+    End Function
+
+    Private Sub Button40_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button40.Click
+        If abc("c") Then RichTextBox4.Text = bigdez(dualmod(y0, y2))
+    End Sub
+
+    Private Sub Button41_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button41.Click
+        If abc("c") Then RichTextBox4.Text = bigdez(dualmod(y1, y2))
+    End Sub
+
+    Private Sub Button42_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button42.Click
+        s = RichTextBox1.Text : RichTextBox1.Text = RichTextBox2.Text : RichTextBox2.Text = s
+    End Sub
+
+    Private Sub Button43_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button43.Click
+        If abc("b") Then RichTextBox4.Text = bigdez(dualdiv(y0, y1))
+    End Sub
+
+    Private Sub Button44_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button44.Click
+        If abc() Then RichTextBox4.Text = bigdez(dualadd(y0, y1))
+    End Sub
+
+    Private Sub Button45_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button45.Click
+        If abc("c") Then RichTextBox4.Text = bigdez(dualmod(dualadd(y0, y1), y2))
+    End Sub
+
+    Private Sub Button46_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button46.Click
+        If abc() Then RichTextBox4.Text = bigdez(dualdif(y0, y1))
+    End Sub
+
+    Private Sub Button47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button47.Click
+        If abc("c") Then RichTextBox4.Text = bigdez(dualmod(dualdif(y0, y1), y2))
+    End Sub
+
+    Private Sub Button48_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button48.Click
+        If abc() Then RichTextBox4.Text = bigdez(dualmult(y0, y1))
+    End Sub
+
+    Private Sub Button49_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button49.Click
+        If abc("c") Then RichTextBox4.Text = bigdez(dualmod(dualmult(y0, y1), y2))
+    End Sub
+
+    Private Sub Button50_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button50.Click
+        ' The outer mod makes a ^ 0 mod 1 come out 0, not potmod's 1.
+        If abc("c") Then RichTextBox4.Text = bigdez(dualmod(potmod(y0, y1, y2), y2))
+    End Sub
+
+    Private Sub Button51_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button51.Click
+        If abc() Then RichTextBox4.Text = bigdez(pot(y0, y1))
+    End Sub
+
+    Private Sub Button52_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button52.Click
+        abc()
+        ' dualggt2 never ends when both are 0.
+        If y0 = "0" And y1 = "0" Then MsgBox("a und b dürfen nicht beide 0 sein.") : Exit Sub
+        RichTextBox4.Text = bigdez(dualggt2(y0, y1))
+    End Sub
+
+    Private Sub Button53_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button53.Click
+        s = RichTextBox1.Text : RichTextBox1.Text = RichTextBox3.Text : RichTextBox3.Text = s
+    End Sub
+
+    Private Sub Button54_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button54.Click
+        s = RichTextBox1.Text : RichTextBox1.Text = RichTextBox4.Text : RichTextBox4.Text = s
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If abc() Then RichTextBox4.Text = bigdez(dualsqrt(y0))
+    End Sub
+
+    Private Sub Button56_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button56.Click
+        If Not abc("c") Then Exit Sub
+        If dualggt2(y0, y2) <> "1" Then MsgBox("a hat kein Inverses modulo c, denn ggT(a, c) ist nicht 1.") : Exit Sub
+        ' The outer mod makes the inverse modulo 1 come out 0.
+        RichTextBox4.Text = bigdez(dualmod(dualinv(y0, y2), y2))
+    End Sub
+
+    ''' <summary>
+    ''' Reads s in the first base ticked in q and returns it in the first base ticked in z, both in
+    ''' the order dezimal, dual, hexadezimal, oktal. Nothing, after a message, if a side has none.
+    ''' </summary>
+    Private Function konvert(ByVal s As String, ByVal q() As CheckBox, ByVal z() As CheckBox) As String
+        s = s.ToLower()
+        If q(0).Checked Then
+            s = bigdual(dezimalonly(s))
+        ElseIf q(1).Checked Then
+            s = dualonly(s)
+        ElseIf q(2).Checked Then
+            s = bighexdual(hexaonly(s))
+        ElseIf q(3).Checked Then
+            s = bigoktdual(oktalonly(s))
+        Else
+            MsgBox("Bitte wähle auf beiden Seiten eine Basis.") : Return Nothing
+        End If
+        s = dualnorm(s)
+        If z(0).Checked Then Return bigdez(s)
+        If z(1).Checked Then Return s
+        If z(2).Checked Then Return bigdualhex(s)
+        If z(3).Checked Then Return bigdualokt(s)
+        MsgBox("Bitte wähle auf beiden Seiten eine Basis.")
+        Return Nothing
+    End Function
+
+    Private Sub Button38_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button38.Click
+        s = konvert(rtb1.Text, {cbq1, cbq2, cbq3, cbq4}, {cbz1, cbz2, cbz3, cbz4})
+        If s IsNot Nothing Then rtb2.Text = s
+    End Sub
+
+    Private Sub Button39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button39.Click
+        s = konvert(rtb2.Text, {cbz1, cbz2, cbz3, cbz4}, {cbq1, cbq2, cbq3, cbq4})
+        If s IsNot Nothing Then rtb1.Text = s
+    End Sub
+
 End Class

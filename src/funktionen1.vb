@@ -742,8 +742,8 @@ Module funktionen1
 
     ''' <summary>
     ''' Integer square root by narrowing. q is an upper bound. When x*x is too small, x jumps
-    ''' halfway toward q plus one. Otherwise x becomes the new q and is halved. If the final x has
-    ''' x*x &lt;&gt; m, it is lowered by one. Examples: "1001" (9) gives "11", "1010" (10) gives
+    ''' halfway toward q plus one. Otherwise x becomes the new q and is halved. The final x is
+    ''' lowered while x*x &gt; m. Examples: "1001" (9) gives "11", "1010" (10) gives
     ''' "11", "10000" (16) gives "100", and "0" gives "0".
     ''' </summary>
     Public Function dualsqrt(ByVal m As String) As String
@@ -764,7 +764,10 @@ Module funktionen1
                 x = dualdiv(x, "10")
             End If
         Loop
-        If dualmult(x, x) <> m Then x = dualdif(x, "1")
+        ' x can end one or two above the root (8 ends at 4), so it is lowered while x*x > m.
+        Do While dualmult(x, x).Length > m.Length Or (dualmult(x, x).Length = m.Length And dualmult(x, x) > m)
+            x = dualdif(x, "1")
+        Loop
         Return x
     End Function
 
