@@ -540,6 +540,8 @@
             ProgressBar6.Value = startline
         Next
         TabControl1.Enabled = True
+    End Sub
+
     Private Sub Button37_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button37.Click
         y0 = bigdual(dezimalonly(TextBox27.Text))
         y1 = bigdual(dezimalonly(TextBox28.Text))
