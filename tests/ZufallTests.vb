@@ -1,10 +1,4 @@
 Public Class ZufallTests
-    ' Raises MouseMove the way a mouse reaches it: through the control's protected OnMouseMove.
-    Private Shared Sub MoveOver(ByVal c As Control)
-        GetType(Control).GetMethod("OnMouseMove", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic) _
-            .Invoke(c, New Object() {New MouseEventArgs(MouseButtons.None, 0, 10, 10, 0)})
-    End Sub
-
     <Fact>
     Public Sub MouseOverPictureGivesNumbersFromLowerToUpperBound()
         UI.Run(Sub()
@@ -13,7 +7,7 @@ Public Class ZufallTests
                    f.TextBox3.Text = "1"
                    Dim seen As New Collections.Generic.HashSet(Of String)
                    For k = 1 To 300
-                       MoveOver(f.PictureBox5)
+                       UI.Raise(f.PictureBox5, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 10, 10, 0))
                        seen.Add(f.TextBox29.Text)
                    Next
                    Assert.True(seen.SetEquals({"-1", "0", "1"}), String.Join(" ", seen))
@@ -22,7 +16,7 @@ Public Class ZufallTests
                        f.TextBox2.Text = bounds(0)
                        f.TextBox3.Text = bounds(1)
                        f.TextBox29.Text = ""
-                       Assert.Equal("", UI.Messages(Sub() MoveOver(f.PictureBox5)))
+                       Assert.Equal("", UI.Messages(Sub() UI.Raise(f.PictureBox5, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 10, 10, 0))))
                        Assert.Equal("", f.TextBox29.Text)
                    Next
                End Sub)
