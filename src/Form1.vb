@@ -237,7 +237,7 @@
     End Sub
 
     Private Sub Form1_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
-        Me.BringToFront()
+        If Me.Enabled Then Me.BringToFront()
     End Sub
 
     Private Sub PictureBox5_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox5.MouseMove
@@ -508,7 +508,7 @@
             txtline(i) = iofunk1.txtline(i)
         Next
         TextBox20.Text = ""
-        perm("", TextBox18.Text)
+        perm("", TextBox18.Text.ToLower())
     End Sub
 
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click

@@ -11,9 +11,9 @@ Public Class AnagrammSucheTests
                    Dim f = UI.Main(UI.Forms.Form1.Anagramme)
                    f.TextBox19.Text = Dictionary("otto", "rose", "toto", "tot", "otto")
                    f.TextBox20.Text = "alt"
-                   f.TextBox18.Text = "toot"
+                   f.TextBox18.Text = "Toot"
                    f.Button26.PerformClick()
-                   ' "toot" has repeated letters, so each hit is met four times.
+                   ' "Toot" is searched in lower case; it has repeated letters, so each hit is met four times.
                    Assert.Equal("toto   otto   ", f.TextBox20.Text)
                    Assert.Equal("toot", f.Label52.Text)
                End Sub)
