@@ -184,7 +184,8 @@ Partial Public Class Form1
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
         If Not IO.File.Exists(TextBox10.Text) Then MsgBox("Datei '" & TextBox10.Text & "' existiert nicht !") : Exit Sub
         If TextBox12.Text = "" Then MsgBox("Noch kein Ziel angegeben !") : Exit Sub
-        ' Both early exits are above this line, so the tab control is always re-enabled at the
+        If Not IsNumeric(TextBox11.Text) Then MsgBox("Bitte gib eine Mindestlänge ein !") : Exit Sub
+        ' All early exits are above this line, so the tab control is always re-enabled at the
         ' end.
         TabControl1.Enabled = False
         readfile(TextBox10.Text)
@@ -464,7 +465,7 @@ Partial Public Class Form1
         MsgBox(CStr(inv(3, 26)))
     End Sub
 
-    Private Sub DomainUpDown2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown2.Click
+    Private Sub DomainUpDown2_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown2.SelectedItemChanged
         Label34.Text = inv(CLng(DomainUpDown2.Text), 26)
     End Sub
 

@@ -105,9 +105,9 @@ Partial Public Class Form1
         ' With pair analysis on, rank five gets no "r" here, because the pairs below pick the
         ' r letter instead.
         If CheckBox7.Checked = False Then statistik.buchstabeneu(z5).Text = "r"
-        If CheckBox7.Checked = True Then
+        If CheckBox7.Checked = True And t.Length > 1 Then
             a = 0
-            ' Needs at least two letters. a is the index of the last distinct pair stored.
+            ' The test above ensures two letters. a is the index of the last distinct pair stored.
             ' Only 26 * 26 = 676 distinct pairs exist, so a stays at most 675.
             txtline(0) = t.Substring(0, 2)
             bigrammcount(0) = 1
@@ -161,7 +161,7 @@ Partial Public Class Form1
                 ' Keeps the top ten pairs, with x0 the highest count and its pair in y0. Only
                 ' a strictly larger count moves a pair up, so among ties the pair seen first
                 ' stays ahead. Slots stay empty strings when there are fewer than ten distinct
-                ' pairs.
+                ' pairs, and the checks below skip them.
                 If bigrammcount(j) > x0 Then
                     x9 = x8
                     x8 = x7
@@ -292,13 +292,13 @@ Partial Public Class Form1
                 ' starting with e among ranks two to five names r ("er"). Otherwise the top
                 ' pair itself is taken as "er".
                 If y0.Substring(1, 1) = Chr(z2 + 97) Then
-                    If y1.Substring(0, 1) = Chr(z1 + 97) Then
+                    If y1 <> "" AndAlso y1.Substring(0, 1) = Chr(z1 + 97) Then
                         statistik.buchstabeneu(Asc(y1.Substring(1, 1)) - 97).Text = "r"
-                    ElseIf y2.Substring(0, 1) = Chr(z1 + 97) Then
+                    ElseIf y2 <> "" AndAlso y2.Substring(0, 1) = Chr(z1 + 97) Then
                         statistik.buchstabeneu(Asc(y2.Substring(1, 1)) - 97).Text = "r"
-                    ElseIf y3.Substring(0, 1) = Chr(z1 + 97) Then
+                    ElseIf y3 <> "" AndAlso y3.Substring(0, 1) = Chr(z1 + 97) Then
                         statistik.buchstabeneu(Asc(y3.Substring(1, 1)) - 97).Text = "r"
-                    ElseIf y4.Substring(0, 1) = Chr(z1 + 97) Then
+                    ElseIf y4 <> "" AndAlso y4.Substring(0, 1) = Chr(z1 + 97) Then
                         statistik.buchstabeneu(Asc(y4.Substring(1, 1)) - 97).Text = "r"
                     End If
                 Else
@@ -306,41 +306,41 @@ Partial Public Class Form1
                 End If
                 ' The first pair among ranks two to six whose second letter is none of the
                 ' seven most frequent letters is taken as "ch".
-                If y1.Substring(1, 1) <> Chr(z1 + 97) And y1.Substring(1, 1) <> Chr(z2 + 97) And y1.Substring(1, 1) <> Chr(z3 + 97) And y1.Substring(1, 1) <> Chr(z4 + 97) And y1.Substring(1, 1) <> Chr(z5 + 97) And y1.Substring(1, 1) <> Chr(z6 + 97) And y1.Substring(1, 1) <> Chr(z7 + 97) Then
+                If y1 <> "" AndAlso (y1.Substring(1, 1) <> Chr(z1 + 97) And y1.Substring(1, 1) <> Chr(z2 + 97) And y1.Substring(1, 1) <> Chr(z3 + 97) And y1.Substring(1, 1) <> Chr(z4 + 97) And y1.Substring(1, 1) <> Chr(z5 + 97) And y1.Substring(1, 1) <> Chr(z6 + 97) And y1.Substring(1, 1) <> Chr(z7 + 97)) Then
                     statistik.buchstabeneu(Asc(y1.Substring(0, 1)) - 97).Text = "c"
                     statistik.buchstabeneu(Asc(y1.Substring(1, 1)) - 97).Text = "h"
-                ElseIf y2.Substring(1, 1) <> Chr(z1 + 97) And y2.Substring(1, 1) <> Chr(z2 + 97) And y2.Substring(1, 1) <> Chr(z3 + 97) And y2.Substring(1, 1) <> Chr(z4 + 97) And y2.Substring(1, 1) <> Chr(z5 + 97) And y2.Substring(1, 1) <> Chr(z6 + 97) And y2.Substring(1, 1) <> Chr(z7 + 97) Then
+                ElseIf y2 <> "" AndAlso (y2.Substring(1, 1) <> Chr(z1 + 97) And y2.Substring(1, 1) <> Chr(z2 + 97) And y2.Substring(1, 1) <> Chr(z3 + 97) And y2.Substring(1, 1) <> Chr(z4 + 97) And y2.Substring(1, 1) <> Chr(z5 + 97) And y2.Substring(1, 1) <> Chr(z6 + 97) And y2.Substring(1, 1) <> Chr(z7 + 97)) Then
                     statistik.buchstabeneu(Asc(y2.Substring(0, 1)) - 97).Text = "c"
                     statistik.buchstabeneu(Asc(y2.Substring(1, 1)) - 97).Text = "h"
-                ElseIf y3.Substring(1, 1) <> Chr(z1 + 97) And y3.Substring(1, 1) <> Chr(z2 + 97) And y3.Substring(1, 1) <> Chr(z3 + 97) And y3.Substring(1, 1) <> Chr(z4 + 97) And y3.Substring(1, 1) <> Chr(z5 + 97) And y3.Substring(1, 1) <> Chr(z6 + 97) And y3.Substring(1, 1) <> Chr(z7 + 97) Then
+                ElseIf y3 <> "" AndAlso (y3.Substring(1, 1) <> Chr(z1 + 97) And y3.Substring(1, 1) <> Chr(z2 + 97) And y3.Substring(1, 1) <> Chr(z3 + 97) And y3.Substring(1, 1) <> Chr(z4 + 97) And y3.Substring(1, 1) <> Chr(z5 + 97) And y3.Substring(1, 1) <> Chr(z6 + 97) And y3.Substring(1, 1) <> Chr(z7 + 97)) Then
                     statistik.buchstabeneu(Asc(y3.Substring(0, 1)) - 97).Text = "c"
                     statistik.buchstabeneu(Asc(y3.Substring(1, 1)) - 97).Text = "h"
-                ElseIf y4.Substring(1, 1) <> Chr(z1 + 97) And y4.Substring(1, 1) <> Chr(z2 + 97) And y4.Substring(1, 1) <> Chr(z3 + 97) And y4.Substring(1, 1) <> Chr(z4 + 97) And y4.Substring(1, 1) <> Chr(z5 + 97) And y4.Substring(1, 1) <> Chr(z6 + 97) And y4.Substring(1, 1) <> Chr(z7 + 97) Then
+                ElseIf y4 <> "" AndAlso (y4.Substring(1, 1) <> Chr(z1 + 97) And y4.Substring(1, 1) <> Chr(z2 + 97) And y4.Substring(1, 1) <> Chr(z3 + 97) And y4.Substring(1, 1) <> Chr(z4 + 97) And y4.Substring(1, 1) <> Chr(z5 + 97) And y4.Substring(1, 1) <> Chr(z6 + 97) And y4.Substring(1, 1) <> Chr(z7 + 97)) Then
                     statistik.buchstabeneu(Asc(y4.Substring(0, 1)) - 97).Text = "c"
                     statistik.buchstabeneu(Asc(y4.Substring(1, 1)) - 97).Text = "h"
-                ElseIf y5.Substring(1, 1) <> Chr(z1 + 97) And y5.Substring(1, 1) <> Chr(z2 + 97) And y5.Substring(1, 1) <> Chr(z3 + 97) And y5.Substring(1, 1) <> Chr(z4 + 97) And y5.Substring(1, 1) <> Chr(z5 + 97) And y5.Substring(1, 1) <> Chr(z6 + 97) And y5.Substring(1, 1) <> Chr(z7 + 97) Then
+                ElseIf y5 <> "" AndAlso (y5.Substring(1, 1) <> Chr(z1 + 97) And y5.Substring(1, 1) <> Chr(z2 + 97) And y5.Substring(1, 1) <> Chr(z3 + 97) And y5.Substring(1, 1) <> Chr(z4 + 97) And y5.Substring(1, 1) <> Chr(z5 + 97) And y5.Substring(1, 1) <> Chr(z6 + 97) And y5.Substring(1, 1) <> Chr(z7 + 97)) Then
                     statistik.buchstabeneu(Asc(y5.Substring(0, 1)) - 97).Text = "c"
                     statistik.buchstabeneu(Asc(y5.Substring(1, 1)) - 97).Text = "h"
                 End If
                 ' The first pair among ranks two to ten starting with the n letter is taken as
                 ' "nd".
-                If y1.Substring(0, 1) = Chr(z2 + 97) Then
+                If y1 <> "" AndAlso y1.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y1.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y2.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y2 <> "" AndAlso y2.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y2.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y3.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y3 <> "" AndAlso y3.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y3.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y4.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y4 <> "" AndAlso y4.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y4.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y5.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y5 <> "" AndAlso y5.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y5.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y6.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y6 <> "" AndAlso y6.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y6.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y7.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y7 <> "" AndAlso y7.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y7.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y8.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y8 <> "" AndAlso y8.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y8.Substring(1, 1)) - 97).Text = "d"
-                ElseIf y9.Substring(0, 1) = Chr(z2 + 97) Then
+                ElseIf y9 <> "" AndAlso y9.Substring(0, 1) = Chr(z2 + 97) Then
                     statistik.buchstabeneu(Asc(y9.Substring(1, 1)) - 97).Text = "d"
                 End If
             End If

@@ -190,11 +190,12 @@ Partial Public Class Form1
                     beeplong()
                 ElseIf s.Substring(i, 1) = " " Then
                     ' Each space pauses 0.5 s, timed with DateAndTime.Timer (seconds since
-                    ' midnight). DoEvents keeps the form responding to input meanwhile.
+                    ' midnight, so a pause ends early when it wraps to 0 at midnight). DoEvents
+                    ' keeps the form responding to input meanwhile.
                     x1 = DateAndTime.Timer : x2 = x1 + 0.5
                     ' Each beep blocks until its sound finishes, so morseoff is only checked
                     ' during the pauses for spaces, and a stop takes effect at the next space.
-                    While DateAndTime.Timer < x2
+                    While DateAndTime.Timer < x2 And DateAndTime.Timer >= x1
                         If morseoff Then GoTo exitloop
                         Application.DoEvents()
                     End While
@@ -215,9 +216,9 @@ exitloop:
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         TextBox26.Text = funktionen1.alphonly(TextBox26.Text)
         t = TextBox26.Text
-        ' The target file is deleted before the length check, so it is removed even when the word
-        ' is rejected as too short.
-        If File.Exists(TextBox24.Text) = True Then File.Delete(TextBox24.Text)
+        If TextBox24.Text = "" Then MsgBox("Noch kein Ziel angegeben !") : Exit Sub
+        ' The target file is deleted only when the word is long enough to be written.
+        If t.Length >= 2 And File.Exists(TextBox24.Text) = True Then File.Delete(TextBox24.Text)
         If t.Length < 2 Then
             MsgBox("Die Wortlänge sollte mindestens '2' betragen")
         Else

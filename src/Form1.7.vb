@@ -3,13 +3,14 @@ Partial Public Class Form1
 
     Private Sub Button60_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button60.Click
         i = numonly(TextBox37.Text)
-        If i < 9 Then MsgBox("kein sinnvoller wert in PHI(N)") : Exit Sub
+        ' Encryption needs e of at least 9, and PHI(N) = 9 has no such e coprime to it.
+        If i < 10 Then MsgBox("kein sinnvoller wert in PHI(N)") : Exit Sub
         Randomize()
         Do
-            ' Rnd returns values in [0,1), so the candidate lies between 0 and phi(N); a draw of 0
-            ' (ggt needs positive arguments) or one that isn't coprime to phi(N) is retried.
+            ' Rnd returns values in [0,1), so the candidate lies between 0 and phi(N); a draw below
+            ' 9 (which encryption rejects) or one that isn't coprime to phi(N) is retried.
             j = i * Rnd()
-        Loop Until j > 0 AndAlso ggt(i, j) = 1
+        Loop Until j >= 9 AndAlso ggt(i, j) = 1
         TextBox38.Text = j
         ' Private exponent is the inverse of e modulo phi(N); e.g. phi=20, e=3 gives d=7, since
         ' 3*7=21 leaves 1.
@@ -23,7 +24,8 @@ Partial Public Class Form1
         b = numonly(TextBox36.Text)
         y0 = bigdual(a) 'in duales Format
         y1 = bigdual(b)
-        If a < 9 Or b < 9 Then MsgBox("Bitte gib vernünftige Werte für e und N ein.") : Exit Sub
+        ' N must exceed 65535, the largest two-character block, or blocks are reduced modulo N.
+        If a < 9 Or b < 65536 Then MsgBox("Bitte gib vernünftige Werte für e und N ein.") : Exit Sub
         If s = "" Then MsgBox("Einen leeren Text mag ich net verschlüsseln.") : Exit Sub
         ' An odd-length text gets a trailing space so that it splits into whole two-character
         ' blocks; decryption returns that space too.
@@ -56,7 +58,7 @@ Partial Public Class Form1
         s = ""
         'auf gelände erst mal feld einrichten
         txtline(0) = ""
-        Do
+        Do Until i = t.Length
             ' Every space starts a new entry and is copied into it, so entries look like " 123";
             ' consecutive spaces leave entries without digits.
             If t.Substring(i, 1) = " " Then
@@ -65,7 +67,7 @@ Partial Public Class Form1
             End If
             txtline(j) = txtline(j) & t.Substring(i, 1)  'kopieren
             i += 1      'wachsen
-        Loop Until i = t.Length
+        Loop
         'gefundenes feld entleeren (codezahlen isolieren)
         Dim hoch As Long
         a = 0      'array dif() hochzählen
@@ -95,9 +97,9 @@ Partial Public Class Form1
         For i = 1 To (hoch2)
             u = potmod(bigdual(dif(i)), y0, y1) 'entschlüsseln
             j = bigdez(u)           'zurücksetzen in dezimale zahl
-            ' A result above 65536 cannot come from two character codes, so the key does not fit
+            ' A result above 65535 cannot come from two character codes, so the key does not fit
             ' the text.
-            If j > 65536 Then MsgBox("Verschlüsselter Text paßt nicht zu Schlüssel !") : Exit For
+            If j > 65535 Then MsgBox("Verschlüsselter Text paßt nicht zu Schlüssel !") : Exit For
             'wandeln und anhängen an klartext
             s = s & Chr(j \ 256) & Chr(j Mod 256)
         Next

@@ -840,7 +840,8 @@ Module funktionen1
         result = ""
         If u <> "" And v <> "" Then
             If v.Length > 1 And v.Substring(0, 1) = "0" Then
-                If u.Length > 1 And u.Substring(0, 1) <> "1" Then
+                ' A non-negative u gives u + |v|; a negative u gives |v| - |u| below.
+                If u.Length = 1 Or u.Substring(0, 1) = "1" Then
                     result = dualadd(u, v)
                 Else
                     t = u
@@ -944,7 +945,7 @@ Module funktionen1
 
     ''' <summary>
     ''' Returns a code, not a Boolean: "00" for zero, "0" when no trial divisor divides x, and
-    ''' otherwise the divisor found. Divisors from 2 up to dualsqrt(x) + 1 are tried in increasing
+    ''' otherwise the divisor found. Divisors from 2 up to dualsqrt(x) are tried in increasing
     ''' order, so the first hit is the smallest. Example: "1111" (15) gives "11" (3), and "111" (7)
     ''' gives "0".
     ''' </summary>
@@ -956,7 +957,7 @@ Module funktionen1
         If x = "0" Then
             result = False
         Else
-            r = dualadd(dualsqrt(x), "1")
+            r = dualsqrt(x)
             Do While (number.Length < r.Length Or (number.Length = r.Length And number <= r)) And result = True
                 If dualmod(x, number) = "0" Then
                     result = False

@@ -22,7 +22,8 @@ Module iofunk1
     End Sub
     Public Sub writefile(ByVal x As String)
         Dim i As Long
-        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(x)
+        ' Writes with the same ANSI code page that readfile reads.
+        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(x, False, System.Text.Encoding.Default)
             For i = 1 To zeilen
                 sw.WriteLine(txtline(i))
             Next

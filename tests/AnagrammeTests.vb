@@ -15,7 +15,11 @@ Public Class AnagrammeTests
                    Dim f = UI.Main(UI.Forms.Form1.Anagramme)
                    f.TextBox26.Text = "a"
                    Assert.Contains("Die Wortlänge sollte mindestens '2' betragen", UI.Messages(Sub() f.Button36.PerformClick()))
+                   f.TextBox24.Text = ""
+                   f.TextBox26.Text = "ab"
+                   Assert.Contains("Noch kein Ziel angegeben", UI.Messages(Sub() f.Button36.PerformClick()))
+                   Assert.True(f.TabControl1.Enabled)
                End Sub)
-        Assert.False(File.Exists(target))
+        Assert.Equal(6, File.ReadAllLines(target).Length)
     End Sub
 End Class

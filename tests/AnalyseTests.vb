@@ -25,6 +25,20 @@ Public Class AnalyseTests
     End Sub
 
     <Fact>
+    Public Sub PairAnalysisOfShortTextsEnds()
+        UI.Run(Sub()
+                   Dim f = UI.Main(UI.Forms.Form1.analyse)
+                   f.CheckBox7.Checked = True
+                   For Each kurz In {"a", "aab"}
+                       UI.Forms.winout.tb2.Text = kurz
+                       f.Button15.PerformClick()
+                       Assert.False(f.ProgressBar3.Visible)
+                       Assert.True(f.TabControl1.Enabled)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EmptyTextIsNotCounted()
         UI.Run(Sub()
                    Dim f = UI.Main(UI.Forms.Form1.analyse)

@@ -79,6 +79,14 @@ Public Class BigNumberTests
     End Sub
 
     <Fact>
+    Public Sub SignedDifferenceSubtractsANegativeValue()
+        ' A leading 0 marks a negative binary number, so "010" is -2 and "011" is -3.
+        Assert.Equal("111", Global.Evvitro._2.funktionen1.dualdifneg("101", "010"))
+        Assert.Equal("0", Global.Evvitro._2.funktionen1.dualdifneg("010", "010"))
+        Assert.Equal("01", Global.Evvitro._2.funktionen1.dualdifneg("011", "010"))
+    End Sub
+
+    <Fact>
     Public Sub ConversionUsesFirstTickedBaseEachWayAndMissingBaseIsReported()
         UI.Run(Sub()
                    Dim f = UI.Main(UI.Forms.Form1.konv)

@@ -42,7 +42,6 @@ Public Class MonoalphabetischTests
         UI.Run(Sub()
                    Dim f = UI.Main(UI.Forms.Form1.mono)
                    f.DomainUpDown2.SelectedIndex = f.DomainUpDown2.Items.IndexOf("5")
-                   UI.Raise(f.DomainUpDown2, "OnClick", EventArgs.Empty)
                    Assert.Equal("21", f.Label34.Text)
                    f.TextBox14.Text = "x34"
                    UI.Raise(f.TextBox14, "OnLeave", EventArgs.Empty)

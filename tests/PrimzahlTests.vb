@@ -6,6 +6,9 @@ Public Class PrimzahlTests
                    f.TextBox4.Text = "97"
                    f.Button5.PerformClick()
                    Assert.Equal("97 ist eine Primzahl.", f.Label7.Text)
+                   f.TextBox4.Text = "2"
+                   f.Button5.PerformClick()
+                   Assert.Equal("2 ist eine Primzahl.", f.Label7.Text)
                    f.CheckBox14.Checked = True
                    f.TextBox4.Text = "360"
                    f.Button5.PerformClick()

@@ -21,11 +21,17 @@ Public Class RsaTests
     End Sub
 
     <Fact>
-    Public Sub SmallPhiIsReported()
+    Public Sub SmallValuesAndEmptyCiphertextAreReported()
         UI.Run(Sub()
                    Dim f = UI.Main(UI.Forms.Form1.rsa)
                    f.TextBox37.Text = "8"
                    Assert.Contains("kein sinnvoller wert in PHI(N)", UI.Messages(Sub() f.Button60.PerformClick()))
+                   f.TextBox36.Text = "3233" : f.TextBox38.Text = "17"
+                   UI.Forms.winout.tb1.Text = "Hallo"
+                   Assert.Contains("vernünftige Werte", UI.Messages(Sub() f.Button61.PerformClick()))
+                   UI.Forms.winout.tb2.Text = ""
+                   f.Button62.PerformClick()
+                   Assert.Equal("", UI.Forms.winout.tb1.Text)
                End Sub)
     End Sub
 

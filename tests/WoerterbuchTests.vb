@@ -25,6 +25,9 @@ Public Class WoerterbuchTests
                    f.CheckBox3.Checked = True : f.CheckBox4.Checked = True : f.CheckBox5.Checked = True
                    Assert.Contains("Gesamtzeilen : 3", UI.Messages(Sub() f.Button12.PerformClick()))
                    Assert.True(f.TabControl1.Enabled)
+                   f.TextBox11.Text = ""
+                   Assert.Contains("Mindestlänge", UI.Messages(Sub() f.Button12.PerformClick()))
+                   Assert.True(f.TabControl1.Enabled)
                End Sub)
         Assert.Equal({"groesse", "haus", "oel"}, File.ReadAllLines(target))
     End Sub
