@@ -51,12 +51,12 @@ Module funktionen1
         numonly = CLng(result)
     End Function
 
-    Public Function alphonly(ByVal i As String) As String
-        i = i.ToLower()
+    Public Function alphonly(ByVal s As String) As String
+        s = s.ToLower()
         alphonly = ""
         Dim j As Long
-        For j = 0 To i.Length - 1
-            If i.Substring(j, 1) >= "a" And i.Substring(j, 1) <= "z" Then alphonly = alphonly & i.Substring(j, 1)
+        For j = 0 To s.Length - 1
+            If s.Substring(j, 1) >= "a" And s.Substring(j, 1) <= "z" Then alphonly = alphonly & s.Substring(j, 1)
         Next j
     End Function
 
@@ -154,12 +154,12 @@ Module funktionen1
     End Function
 
     ''' <summary>
-    ''' Absolute difference |u - v|. The larger value is swapped into u, so the borrow (passing_on)
+    ''' Absolute difference |u - v|. The larger value is swapped into u, so the borrow (in carry)
     ''' never runs past the top bit. The comparisons assume no leading zeros. An empty argument
     ''' gives "0". Example: "101", "1000" gives "11".
     ''' </summary>
     Public Function dualdif(ByVal u As String, ByVal v As String) As String
-        Dim passing_on As Boolean = False
+        Dim carry As Boolean = False
         Dim t As String = ""
         Dim difference_bit As String = ""
         Dim result As String = ""
@@ -178,29 +178,29 @@ Module funktionen1
                 Dim um, vm As String
                 um = u.Substring(j, 1)
                 vm = v.Substring(j, 1)
-                If um = "1" And vm = "0" And passing_on = False Then
+                If um = "1" And vm = "0" And carry = False Then
                     difference_bit = "1"
-                ElseIf um = "1" And (vm = "1" Or passing_on = True) And Not (vm = "1" And passing_on = True) Then
+                ElseIf um = "1" And (vm = "1" Or carry = True) And Not (vm = "1" And carry = True) Then
                     difference_bit = "0"
-                    passing_on = False
-                ElseIf um = "1" And vm = "1" And passing_on = True Then
+                    carry = False
+                ElseIf um = "1" And vm = "1" And carry = True Then
                     difference_bit = "1"
-                ElseIf um = "0" And vm = "0" And passing_on = False Then
+                ElseIf um = "0" And vm = "0" And carry = False Then
                     difference_bit = "0"
-                ElseIf um = "0" And (vm = "1" Or passing_on = True) And Not (vm = "1" And passing_on = True) Then
-                    difference_bit = "1" 'und passing_on bleibt = true
-                    passing_on = True
-                ElseIf um = "0" And vm = "1" And passing_on = True Then
+                ElseIf um = "0" And (vm = "1" Or carry = True) And Not (vm = "1" And carry = True) Then
+                    difference_bit = "1" 'und carry bleibt = true
+                    carry = True
+                ElseIf um = "0" And vm = "1" And carry = True Then
                     difference_bit = "0"
                 End If
                 t = difference_bit & t
             Next j
             result = ""
-            passing_on = False
+            carry = False
             ' Strip leading zeros. An all-zero difference falls through to "0" below.
             For j = 0 To t.Length - 1
-                If passing_on Or t.Substring(j, 1) = "1" Then
-                    passing_on = True
+                If carry Or t.Substring(j, 1) = "1" Then
+                    carry = True
                     result = result & t.Substring(j, 1)
                 End If
             Next j
@@ -214,7 +214,7 @@ Module funktionen1
     ''' "0". Example: "11" + "1" gives "100".
     ''' </summary>
     Public Function dualadd(ByVal u As String, ByVal v As String) As String
-        Dim passing_on As Boolean = False
+        Dim carry As Boolean = False
         Dim t As String = ""
         Dim sum_bit As String = ""
         Dim result As String = ""
@@ -227,26 +227,26 @@ Module funktionen1
                 Dim um, vm As String
                 um = u.Substring(j, 1)
                 vm = v.Substring(j, 1)
-                If um = "0" And vm = "0" And passing_on = False Then
+                If um = "0" And vm = "0" And carry = False Then
                     sum_bit = "0"
-                ElseIf ((um = "0" And vm = "0") And passing_on = True) Or (um = "0" And vm = "1" And passing_on = False) Or (um = "1" And vm = "0" And passing_on = False) Then
-                    sum_bit = "1" 'und passing_on ist=false
-                    passing_on = False
-                ElseIf (um = "0" And vm = "1" And passing_on = True) Or (um = "1" And vm = "0" And passing_on = True) Or (um = "1" And vm = "1" And passing_on = False) Then
+                ElseIf ((um = "0" And vm = "0") And carry = True) Or (um = "0" And vm = "1" And carry = False) Or (um = "1" And vm = "0" And carry = False) Then
+                    sum_bit = "1" 'und carry ist=false
+                    carry = False
+                ElseIf (um = "0" And vm = "1" And carry = True) Or (um = "1" And vm = "0" And carry = True) Or (um = "1" And vm = "1" And carry = False) Then
                     sum_bit = "0"
-                    passing_on = True
-                ElseIf um = "1" And vm = "1" And passing_on = True Then
+                    carry = True
+                ElseIf um = "1" And vm = "1" And carry = True Then
                     sum_bit = "1"
                 End If
                 t = sum_bit & t
             Next j
             ' A carry out of the top bit becomes a new leading 1.
-            If passing_on Then t = "1" & t
+            If carry Then t = "1" & t
             result = ""
-            passing_on = False
+            carry = False
             For j = 0 To t.Length - 1
-                If passing_on Or t.Substring(j, 1) = "1" Then
-                    passing_on = True
+                If carry Or t.Substring(j, 1) = "1" Then
+                    carry = True
                     result = result & t.Substring(j, 1)
                 End If
             Next j
@@ -324,11 +324,11 @@ Module funktionen1
     ''' form.
     ''' </summary>
     Public Function dualnorm(ByVal s As String) As String
-        Dim passing_on As Boolean = False
+        Dim one_seen As Boolean = False
         Dim t As String = ""
         For i = 0 To s.Length - 1
-            If passing_on Or s.Substring(i, 1) = "1" Then
-                passing_on = True
+            If one_seen Or s.Substring(i, 1) = "1" Then
+                one_seen = True
                 t = t & s.Substring(i, 1)
             End If
         Next i
@@ -350,26 +350,26 @@ Module funktionen1
         Dim result(9999999) As String
         Dim i As Long
         Dim u As String = ""
-        Dim two_power As String = "1"
+        Dim ten_power As String = "1"
         For i = s.Length - 1 To 0 Step -1
             result(s.Length - 1 - i) = dual(Val(s.Substring(i, 1)))
         Next i
         u = result(0)
         For i = 1 To s.Length - 1
-            two_power = dualmult(two_power, "1010")
-            u = dualadd(u, dualmult(result(i), two_power))
+            ten_power = dualmult(ten_power, "1010")
+            u = dualadd(u, dualmult(result(i), ten_power))
         Next i
         Return u
     End Function
 
     ''' <summary>
-    ''' Same long division as dualmod, but each step appends one quotient bit to three. Example:
+    ''' Same long division as dualmod, but each step appends one bit to quotient. Example:
     ''' "1101" / "11" gives "100" (13 \ 3 = 4). s &lt; t gives "0".
     ''' </summary>
     Public Function dualdiv(ByVal s As String, ByVal t As String) As String
         'Betrachtet nur das Dualsystem mit computer-normierten Zahlen
         'a / b, wenn a >= b
-        Dim three As String = "0"
+        Dim quotient As String = "0"
         Dim i As Long
         Dim x As String = "0"
         t = dualnorm(t)
@@ -382,21 +382,21 @@ Module funktionen1
                     x = dualnorm(x)
                     If x.Length < t.Length Or (x.Length = t.Length And x < t) Then
                         i = i + 1
-                        three = three & "0"
+                        quotient = quotient & "0"
                         If i < s.Length Then x = x & s.Substring(i, 1)
                     Else
                         x = dualdif(x, t)
-                        three = three & "1"
+                        quotient = quotient & "1"
                         i = i + 1
                         If i < s.Length Then x = x & s.Substring(i, 1)
                     End If
 
                 Loop Until i = s.Length
             Else
-                three = "0"
+                quotient = "0"
             End If
         End If
-        Return dualnorm(three)
+        Return dualnorm(quotient)
     End Function
 
     ''' <summary>
@@ -503,18 +503,18 @@ Module funktionen1
         Dim result As String = ""
         If s > "" Then
             For i = s.Length - 1 To 0 Step -1
-                Dim dummy As String
-                Dim two_digit As Long
+                Dim bits As String
+                Dim digit_value As Long
                 If s.Substring(i, 1) > "9" Then
-                    two_digit = (Asc(s.Substring(i, 1)) - Asc("a")) + 10
+                    digit_value = (Asc(s.Substring(i, 1)) - Asc("a")) + 10
                 Else
-                    two_digit = Val(s.Substring(i, 1))
+                    digit_value = Val(s.Substring(i, 1))
                 End If
-                dummy = dual(two_digit)
-                Do Until dummy.Length >= 4 'erzeuge führende Nullen
-                    dummy = "0" + dummy
+                bits = dual(digit_value)
+                Do Until bits.Length >= 4 'erzeuge führende Nullen
+                    bits = "0" + bits
                 Loop
-                result = dummy & result
+                result = bits & result
             Next
         Else
             result = "0000"
@@ -531,14 +531,14 @@ Module funktionen1
         'so daß ihre Länge ohne Rest durch 3 teilbar ist)
         Dim i As Long
         Dim result As String = ""
-        Dim dummy As String = ""
+        Dim bits As String = ""
         If s > "" Then
             For i = s.Length - 1 To 0 Step -1
-                dummy = dual(Val(s.Substring(i, 1)))
-                Do Until dummy.Length >= 3 'erzeuge führende Nullen
-                    dummy = "0" + dummy
+                bits = dual(Val(s.Substring(i, 1)))
+                Do Until bits.Length >= 3 'erzeuge führende Nullen
+                    bits = "0" + bits
                 Loop
-                result = dummy & result
+                result = bits & result
             Next
         Else
             result = "000"
@@ -748,14 +748,14 @@ Module funktionen1
     ''' </summary>
     Public Function dualsqrt(ByVal m As String) As String
         'newton-verfahren
-        Dim test As Boolean = False
+        Dim exact As Boolean = False
         Dim t, x As String
         Dim q As String = m
         x = dualdiv(m, "10")
-        Do While (q.Length > x.Length Or (q.Length = x.Length And q > x)) And test = False
+        Do While (q.Length > x.Length Or (q.Length = x.Length And q > x)) And exact = False
             t = dualmult(x, x)
             If t = m Then
-                test = True
+                exact = True
             ElseIf t.Length < m.Length Or (t.Length = m.Length And t < m) Then
                 x = dualadd(x, dualdiv(dualdif(q, x), "10"))
                 x = dualadd(x, "1")
@@ -830,7 +830,7 @@ Module funktionen1
     ''' "010", which is -2.
     ''' </summary>
     Public Function dualdifneg(ByVal u As String, ByVal v As String) As String
-        Dim passing_on As Boolean = False
+        Dim carry As Boolean = False
         Dim t As String
         Dim vorzeichen As String = ""
         Dim difference_bit As String = ""
@@ -862,28 +862,28 @@ Module funktionen1
                         Dim um, vm As String
                         um = u.Substring(j, 1)
                         vm = v.Substring(j, 1)
-                        If um = "1" And vm = "0" And passing_on = False Then
+                        If um = "1" And vm = "0" And carry = False Then
                             difference_bit = "1"
-                        ElseIf um = "1" And (vm = "1" Or passing_on = True) And Not (vm = "1" And passing_on = True) Then
+                        ElseIf um = "1" And (vm = "1" Or carry = True) And Not (vm = "1" And carry = True) Then
                             difference_bit = "0"
-                            passing_on = False
-                        ElseIf um = "1" And vm = "1" And passing_on = True Then
+                            carry = False
+                        ElseIf um = "1" And vm = "1" And carry = True Then
                             difference_bit = "1"
-                        ElseIf um = "0" And vm = "0" And passing_on = False Then
+                        ElseIf um = "0" And vm = "0" And carry = False Then
                             difference_bit = "0"
-                        ElseIf um = "0" And (vm = "1" Or passing_on = True) And Not (vm = "1" And passing_on = True) Then
-                            difference_bit = "1" 'und passing_on bleibt = true
-                            passing_on = True
-                        ElseIf um = "0" And vm = "1" And passing_on = True Then
+                        ElseIf um = "0" And (vm = "1" Or carry = True) And Not (vm = "1" And carry = True) Then
+                            difference_bit = "1" 'und carry bleibt = true
+                            carry = True
+                        ElseIf um = "0" And vm = "1" And carry = True Then
                             difference_bit = "0"
                         End If
                         t = difference_bit & t
                     Next j
                     result = ""
-                    passing_on = False
+                    carry = False
                     For j = 0 To t.Length - 1
-                        If passing_on Or t.Substring(j, 1) = "1" Then
-                            passing_on = True
+                        If carry Or t.Substring(j, 1) = "1" Then
+                            carry = True
                             result = result & t.Substring(j, 1)
                         End If
                     Next j
@@ -910,28 +910,28 @@ Module funktionen1
                         Dim um, vm As String
                         um = u.Substring(j, 1)
                         vm = v.Substring(j, 1)
-                        If um = "1" And vm = "0" And passing_on = False Then
+                        If um = "1" And vm = "0" And carry = False Then
                             difference_bit = "1"
-                        ElseIf um = "1" And (vm = "1" Or passing_on = True) And Not (vm = "1" And passing_on = True) Then
+                        ElseIf um = "1" And (vm = "1" Or carry = True) And Not (vm = "1" And carry = True) Then
                             difference_bit = "0"
-                            passing_on = False
-                        ElseIf um = "1" And vm = "1" And passing_on = True Then
+                            carry = False
+                        ElseIf um = "1" And vm = "1" And carry = True Then
                             difference_bit = "1"
-                        ElseIf um = "0" And vm = "0" And passing_on = False Then
+                        ElseIf um = "0" And vm = "0" And carry = False Then
                             difference_bit = "0"
-                        ElseIf um = "0" And (vm = "1" Or passing_on = True) And Not (vm = "1" And passing_on = True) Then
-                            difference_bit = "1" 'und passing_on bleibt = true
-                            passing_on = True
-                        ElseIf um = "0" And vm = "1" And passing_on = True Then
+                        ElseIf um = "0" And (vm = "1" Or carry = True) And Not (vm = "1" And carry = True) Then
+                            difference_bit = "1" 'und carry bleibt = true
+                            carry = True
+                        ElseIf um = "0" And vm = "1" And carry = True Then
                             difference_bit = "0"
                         End If
                         t = difference_bit & t
                     Next j
                     result = ""
-                    passing_on = False
+                    carry = False
                     For j = 0 To t.Length - 1
-                        If passing_on Or t.Substring(j, 1) = "1" Then
-                            passing_on = True
+                        If carry Or t.Substring(j, 1) = "1" Then
+                            carry = True
                             result = result & t.Substring(j, 1)
                         End If
                     Next j
@@ -950,37 +950,36 @@ Module funktionen1
     ''' gives "0".
     ''' </summary>
     Public Function isdualprime(ByVal x As String) As String
-        Dim number, r As String
+        Dim divisor, root As String
         Dim result As Boolean = True
         x = dualnorm(x)
-        number = "10"
+        divisor = "10"
         If x = "0" Then
             result = False
         Else
-            r = dualsqrt(x)
-            Do While (number.Length < r.Length Or (number.Length = r.Length And number <= r)) And result = True
-                If dualmod(x, number) = "0" Then
+            root = dualsqrt(x)
+            Do While (divisor.Length < root.Length Or (divisor.Length = root.Length And divisor <= root)) And result = True
+                If dualmod(x, divisor) = "0" Then
                     result = False
                 End If
-                number = dualadd(number, "1")
+                divisor = dualadd(divisor, "1")
             Loop
         End If
         If x = "0" Then
-            number = "00"
+            divisor = "00"
         Else
             If result = True And x <> "1" Then
-                number = "0"
+                divisor = "0"
             Else
                 If x = "1" Then
-                    number = "01"
+                    divisor = "01"
                 Else
-                    ' number was incremented once after the hit, so step back to the divisor
-                    ' itself.
-                    number = dualdif(number, "1")
+                    ' divisor was incremented once after the hit, so it steps back to the hit.
+                    divisor = dualdif(divisor, "1")
                 End If
             End If
         End If
-        Return number
+        Return divisor
     End Function
 
 End Module
