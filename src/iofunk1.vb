@@ -5,25 +5,25 @@ Module iofunk1
     Public txtline(9999999) As String 'Array der Textzeilen
     Public zeilen As Long 'Anzahl der Zeilen
 
-    Public Sub readfile(ByVal x As String)
-        Dim tmp As String
+    Public Sub readfile(ByVal filename As String)
+        Dim zeile As String
         ' Reads with the system's default ANSI code page.
-        Dim filename As New System.IO.StreamReader(x, System.Text.Encoding.Default)
-        tmp = filename.ReadLine
+        Dim reader As New System.IO.StreamReader(filename, System.Text.Encoding.Default)
+        zeile = reader.ReadLine
         zeilen = 0
         ' An empty file leaves zeilen at 0.
-        Do Until tmp Is Nothing
+        Do Until zeile Is Nothing
             zeilen += 1
-            txtline(zeilen) = tmp
+            txtline(zeilen) = zeile
             'line-by-line readin
-            tmp = filename.ReadLine()
+            zeile = reader.ReadLine()
         Loop
-        filename.Close()
+        reader.Close()
     End Sub
-    Public Sub writefile(ByVal x As String)
+    Public Sub writefile(ByVal filename As String)
         Dim i As Long
         ' Writes with the same ANSI code page that readfile reads.
-        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(x, False, System.Text.Encoding.Default)
+        Using sw As System.IO.StreamWriter = New System.IO.StreamWriter(filename, False, System.Text.Encoding.Default)
             For i = 1 To zeilen
                 sw.WriteLine(txtline(i))
             Next

@@ -17,7 +17,7 @@ Public Class statistik
         Me.Visible = False
         Me.DesktopLocation = New Point(0, 0)
         Dim labels(26) As Label 'Labels
-        Dim textboxen(26) As CheckBox
+        Dim checkboxen(26) As CheckBox
         Dim h As Long
         Dim a(26) As Single
         For h = 0 To 25
