@@ -446,7 +446,7 @@ Partial Public Class Form1
         t = winout.tb1.Text
         s = ""
         For i = 0 To t.Length - 1
-            s = s & enc((Asc(t.Substring(i, 1)) - 97))
+            s = s & enc(Asc(t.Substring(i, 1)) - 97)
         Next
         winout.tb2.Text = s
     End Sub
@@ -456,13 +456,13 @@ Partial Public Class Form1
         t = winout.tb2.Text
         s = ""
         For i = 0 To t.Length - 1
-            s = s & dec((Asc(t.Substring(i, 1)) - 97))
+            s = s & dec(Asc(t.Substring(i, 1)) - 97)
         Next
         winout.tb1.Text = s
     End Sub
 
     Private Sub Button15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        MsgBox(CStr(inv(3, 26)))
+        MsgBox(inv(3, 26))
     End Sub
 
     Private Sub DomainUpDown2_SelectedItemChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DomainUpDown2.SelectedItemChanged

@@ -69,10 +69,8 @@ Partial Public Class Form1
             i += 1      'wachsen
         Loop
         'gefundenes feld entleeren (codezahlen isolieren)
-        Dim hoch As Long
         a = 0      'array dif() hochzählen
-        hoch = j   'oberes Ende der Lese-Schleife
-        For i = 0 To hoch
+        For i = 0 To j   'j ist das obere Ende der Lese-Schleife
             b = numonly(txtline(i))
             ' Only positive values are kept, which drops those empty entries; dif is filled from
             ' index 1.
@@ -92,9 +90,7 @@ Partial Public Class Form1
         c = numonly(TextBox36.Text)
         y0 = bigdual(b) 'in duales Format
         y1 = bigdual(c)
-        Dim hoch2 As Long
-        hoch2 = a
-        For i = 1 To (hoch2)
+        For i = 1 To a
             u = potmod(bigdual(dif(i)), y0, y1) 'entschlüsseln
             j = bigdez(u)           'zurücksetzen in dezimale zahl
             ' A result above 65535 cannot come from two character codes, so the key does not fit
@@ -110,7 +106,7 @@ Partial Public Class Form1
         i = numonly(TextBox37.Text)
         If i < 9 Then MsgBox("kein sinnvoller wert in PHI(N)") : Exit Sub
         j = numonly(TextBox38.Text)
-        a = inv((j), i)
+        a = inv(j, i)
         TextBox39.Text = a
     End Sub
 

@@ -790,7 +790,6 @@ Module funktionen1
         x(1) = a
         q(0) = "0"
         q(1) = "1"
-        Dim tmp As String
         Do Until x(1) = "0"
             'q sit immer kleiner als x
             Dim b As String
@@ -817,11 +816,10 @@ Module funktionen1
             q(0) = q(1)
             q(1) = q(2)
         Loop
-        tmp = q(0)
         ' The sign zero does not change the value dualdif sees, so this gives n minus the
         ' magnitude.
-        If tmp.Length > 1 And tmp.Substring(0, 1) = "0" Then tmp = dualdif(n, tmp)
-        Return tmp
+        If q(0).Length > 1 And q(0).Substring(0, 1) = "0" Then q(0) = dualdif(n, q(0))
+        Return q(0)
     End Function
 
     ''' <summary>
