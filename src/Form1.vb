@@ -4,11 +4,6 @@
     'Wird vom Windows Form-Designer benötigt.
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' WithEvents lets any method of this class bind to a control's events with a Handles clause.
-    ''' Removing the keyword or renaming a control breaks those clauses at compile time. Friend
-    ''' makes the controls reachable from anywhere in the assembly but not from outside it.
-    ''' </summary>
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents info As System.Windows.Forms.TabPage
     Friend WithEvents Button1 As System.Windows.Forms.Button
@@ -149,9 +144,7 @@
 
     ''' <summary>
     ''' These fields live as long as the form, so every handler that uses them shares one copy and
-    ''' finds whatever the previous handler left in it. Reset a value before relying on it. Long is
-    ''' 64-bit, so counts up to 9,223,372,036,854,775,807 fit without overflow. All of these start
-    ''' at 0.
+    ''' finds whatever the previous handler left in it. Reset a value before relying on it.
     ''' </summary>
     Dim a As Long
     Dim b As Long
@@ -162,11 +155,6 @@
     Dim i As Long
     Dim j As Long
 
-    ''' <summary>
-    ''' Double fields start at 0.0. Whole numbers stay exact only up to 2^53 =
-    ''' 9,007,199,254,740,992. Beyond that, adding 1 can leave the value unchanged, so large integer
-    ''' results should stay in the Long fields.
-    ''' </summary>
     Dim v As Double
     Dim w As Double
     Dim x As Double
@@ -192,10 +180,6 @@
     Dim x8 As Double
     Dim x9 As Double
 
-    ''' <summary>
-    ''' String fields start as Nothing, not as an empty string. Calling a member such as Length on
-    ''' one before it is assigned throws NullReferenceException.
-    ''' </summary>
     Dim y0 As String
     Dim y1 As String
     Dim y2 As String
@@ -214,10 +198,6 @@
     Dim t As String
     Dim u As String
 
-    ''' <summary>
-    ''' These two are Public, unlike the Dim fields, which are Private to the class. Code outside
-    ''' this class and outside the assembly can read and set them. Both start as False.
-    ''' </summary>
     Public mark As Boolean
     Public morseoff As Boolean
 
